@@ -1,7 +1,7 @@
 Public Class FRM_CatturaPixel
 
     Private Sub FRM_CatturaPixel_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        PG_Impostazioni.SelectedObject = Global.Cattura_Pixel.My.MySettings.Default
+        PG_Impostazioni.SelectedObject = My.Settings
     End Sub
 
     Private Sub BTN_Cattura_Click(sender As Object, e As EventArgs) Handles BTN_Cattura.Click
